@@ -191,17 +191,17 @@ Partial Public Class Form1
             reader.Position = &H3AC4
             NumericUpDown17.Value = reader.ReadUInt8
             reader.Position = &H3AC5
-            NumericUpDown17.Value = reader.ReadUInt8
+            NumericUpDown18.Value = reader.ReadUInt8
             reader.Position = &H3AC6
-            NumericUpDown17.Value = reader.ReadUInt8
+            NumericUpDown19.Value = reader.ReadUInt8
             reader.Position = &H3AC7
-            NumericUpDown17.Value = reader.ReadUInt8
+            NumericUpDown20.Value = reader.ReadUInt8
             reader.Position = &H3AC8
-            NumericUpDown17.Value = reader.ReadUInt8
+            NumericUpDown21.Value = reader.ReadUInt8
             reader.Position = &H3AC9
-            NumericUpDown17.Value = reader.ReadUInt8
+            NumericUpDown22.Value = reader.ReadUInt8
             reader.Position = &H3ACA
-            NumericUpDown17.Value = reader.ReadUInt8
+            NumericUpDown23.Value = reader.ReadUInt8
             reader.Position = &H3B24
             ' The type byte is at 0x3B24. Each ElseIf tests a distinct value, so the
             ' out-of-order 03 and 04 cases still match correctly. Any value not listed, 1A and
@@ -342,7 +342,7 @@ Partial Public Class Form1
             ElseIf ComboBox10.Text = "03" Then
                 ComboBox10.Text = "Ruby"
             ElseIf ComboBox10.Text = "04" Then
-                ComboBox10.Text = "Saphire"
+                ComboBox10.Text = "Sapphire"
             ElseIf ComboBox10.Text = "05" Then
                 ComboBox10.Text = "Emerald"
             ElseIf ComboBox10.Text = "06" Then
@@ -421,7 +421,7 @@ Partial Public Class Form1
             ElseIf ComboBox12.Text = "09" Then
                 ComboBox12.Text = "Mean Frown"
             ElseIf ComboBox12.Text = "0B" Then
-                ComboBox12.Text = "Open Wide"
+                ComboBox12.Text = "Wide Open"
             ElseIf ComboBox12.Text = "0D" Then
                 ComboBox12.Text = "MUSTACHE!!"
             Else

@@ -366,7 +366,7 @@ Partial Public Class Form1
             ElseIf ComboBox10.Text = "Ruby" Then
                 EditWriter.Position = 15230
                 EditWriter.WriteHex("03")
-            ElseIf ComboBox10.Text = "Saphire" Then
+            ElseIf ComboBox10.Text = "Sapphire" Then
                 EditWriter.Position = 15230
                 EditWriter.WriteHex("04")
             ElseIf ComboBox10.Text = "Emerald" Then
@@ -1018,6 +1018,18 @@ Partial Public Class Form1
                 EditWriter.WriteHex("05")
             End If
 
+        End If
+    End Sub
+
+    Private Sub MYWRATH()
+        Dim EditWriter As New PackageIO.Writer(Filepath, PackageIO.Endian.Little, 0, System.IO.FileMode.Open, System.IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
+
+        'The treat: a mustache and the Omochao model
+        If TextBox1.Text = "Sonic Adventure 2" Then
+            EditWriter.Position = 15222
+            EditWriter.WriteHex("0D")
+            EditWriter.Position = 15233
+            EditWriter.WriteHex("02")
         End If
     End Sub
 End Class

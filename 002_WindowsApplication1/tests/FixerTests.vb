@@ -2,7 +2,12 @@ Imports System.Reflection
 Imports WindowsApplication1
 
 Public Class FixerTests
+    Implements IDisposable
     Private ReadOnly SavePath As String = Path.Combine(Path.GetTempPath(), "fixer-" & Guid.NewGuid().ToString("N") & ".bin")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(SavePath)
+    End Sub
 
     ' A 64 KiB file of varied bytes, with 0A at 0xFAA4 to show that each byte keeps two digits.
     Private Function WriteSave() As Byte()
