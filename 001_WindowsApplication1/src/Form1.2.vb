@@ -505,6 +505,7 @@ Partial Public Class Form1
             reader.Position = &H840
             ComboBox1.Text = reader.ReadHex(&H1)
         End If
+        reader.Close()
     End Sub
 
 End Class

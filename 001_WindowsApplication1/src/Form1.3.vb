@@ -776,7 +776,7 @@ Partial Public Class Form1
                 EditWriter.WriteHex("0D")
             ElseIf ComboBox16.Text = "Raccoon (SA2)" Then
                 EditWriter.Position = 15296
-                EditWriter.WriteHex("0F")
+                EditWriter.WriteHex("0E")
             ElseIf ComboBox16.Text = "Dragon (SA2)" Then
                 EditWriter.Position = 15296
                 EditWriter.WriteHex("12")
@@ -1019,6 +1019,7 @@ Partial Public Class Form1
             End If
 
         End If
+        EditWriter.Close(True, False)
     End Sub
 
     Private Sub MYWRATH()
@@ -1031,5 +1032,6 @@ Partial Public Class Form1
             EditWriter.Position = 15233
             EditWriter.WriteHex("02")
         End If
+        EditWriter.Close(True, False)
     End Sub
 End Class

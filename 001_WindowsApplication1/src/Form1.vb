@@ -67,9 +67,10 @@ Partial Public Class Form1
         Dim ofd As New OpenFileDialog
         ofd.Title = "Open a Chao Garden save file."
         ofd.FileName = "savedata.bin"
-        ofd.ShowDialog()
-        Filepath = ofd.FileName
-        Readfile()
+        If ofd.ShowDialog() = DialogResult.OK Then
+            Filepath = ofd.FileName
+            Readfile()
+        End If
     End Sub
 
     ''' <summary>
@@ -83,6 +84,7 @@ Partial Public Class Form1
     ''' Writes the form's values back into the file at Filepath, then reports the result.
     ''' </summary>
     Public Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        If Filepath Is Nothing Then Exit Sub
         ' FileMode.Open needs an existing file and does not truncate it, so any bytes that are not
         ' rewritten keep their old values.
         Dim writer As New Writer(Filepath, Endian.Little, 0, FileMode.Open, FileAccess.Write, FileShare.ReadWrite)

@@ -42,6 +42,8 @@ Public Class EditorTests
 
     Private Function Save(ByVal form As Form1) As Byte()
         CloseMsgBoxDuring(form, Sub() form.Button2_Click(form.Button2, EventArgs.Empty))
+        ' Load and Save have let go of the file.
+        File.Open(SavePath, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
         Return File.ReadAllBytes(SavePath)
     End Function
 
@@ -74,6 +76,12 @@ Public Class EditorTests
         Assert.Equal(New Decimal() {20, 21, 22, 23, 24, 25, 26}, {form.NumericUpDown17.Value, form.NumericUpDown18.Value, form.NumericUpDown19.Value, form.NumericUpDown20.Value, form.NumericUpDown21.Value, form.NumericUpDown22.Value, form.NumericUpDown23.Value})
         Assert.Equal({"Angel", "Red", "Egg Chao", "Flame", "Sapphire", "Wide Open", "Wide Open", "Diamond"}, {form.ComboBox6.Text, form.ComboBox7.Text, form.ComboBox8.Text, form.ComboBox9.Text, form.ComboBox10.Text, form.ComboBox11.Text, form.ComboBox12.Text, form.ComboBox14.Text})
         Assert.Equal({True, True, False, True}, {form.CheckBox1.Checked, form.CheckBox2.Checked, form.CheckBox3.Checked, form.CheckBox4.Checked})
+
+        ' Cancelling the dialog loads nothing.
+        form = New Form1()
+        Dim before As String = form.TextBox1.Text
+        CloseMsgBoxDuring(form, Sub() GetType(Form1).GetMethod("Button1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form.Button1, EventArgs.Empty}))
+        Assert.Equal(before, form.TextBox1.Text)
     End Sub
 
     <Fact>
@@ -87,6 +95,10 @@ Public Class EditorTests
 
     <Fact>
     Public Sub SaveKeepsWhatLoadReadAndWritesTheChosenItems()
+        ' Save before Load writes nothing.
+        Dim unloaded As New Form1()
+        unloaded.Button2_Click(unloaded.Button2, EventArgs.Empty)
+
         Dim data As Byte() = Chao()
         data(&H3B7E) = 0
         Dim form As Form1 = Load(data)
@@ -103,9 +115,10 @@ Public Class EditorTests
         Pick(form.ComboBox10, "Sapphire")
         Pick(form.ComboBox14, "Sapphire")
         Pick(form.ComboBox12, "MUSTACHE!!")
+        Pick(form.ComboBox16, "Raccoon (SA2)")
         form.CheckBox3.Checked = True
         saved = Save(form)
-        Assert.Equal(New Byte() {0, 42, &HFF, &HFF, 4, &HF, &HD, 0}, {saved(15052), saved(15060), saved(15068), saved(15069), saved(15230), saved(15227), saved(15222), saved(15226)})
+        Assert.Equal(New Byte() {0, 42, &HFF, &HFF, 4, &HF, &HD, 0, &HE}, {saved(15052), saved(15060), saved(15068), saved(15069), saved(15230), saved(15227), saved(15222), saved(15226), saved(15296)})
     End Sub
 
     <Fact>

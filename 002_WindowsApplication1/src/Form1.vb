@@ -22,14 +22,17 @@ Public Class Form1
         Dim fileReader As New Reader(filepath, Endian.Little, 0L, FileAccess.Read, FileShare.ReadWrite)
         ' Only the first 0x10000 bytes are kept, and the writes cover that same range.
         a1 = fileReader.ReadBytes(&H10000)
+        fileReader.Close()
         UpdateText()
     End Sub
     'Called when the "Fix" button is pressed, calculates hash and writes result to a1.
     Sub Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Needs Open first, since filepath and a1 are set only by Readfile.
+        ' Does nothing before Open, since filepath and a1 are set only by Readfile.
+        If filepath Is Nothing Then Exit Sub
         Dim fileWriter As New Writer(filepath, Endian.Little, 0L, FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
         WriteChaoSaveChecksum(a1)
         fileWriter.WriteBytes(a1, &H10000, Endian.Little)
+        fileWriter.Close()
         MsgBox("Hash fixed!")
     End Sub
     'Reset hash, set it to something, then calculate it again and update the original.
@@ -68,6 +71,7 @@ Public Class Form1
         ' The file on disk gets the zeroed hash here, before the new one is computed.
         Dim fileWriter As New Writer(filepath, Endian.Little, 0L, FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
         fileWriter.WriteBytes(a1, &H10000, Endian.Little)
+        fileWriter.Close()
     End Sub
     'Calculate hash... somehow.
     Private Shared Function CalcChaoSaveChecksum(ByVal a1 As Byte()) As UInteger

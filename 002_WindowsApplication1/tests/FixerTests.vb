@@ -42,6 +42,10 @@ Public Class FixerTests
     <Fact>
     Public Sub FixWritesTheNewChecksumThatTheTextBoxShows()
         Dim before As Byte() = WriteSave()
+        ' Fix before Open writes nothing.
+        Dim unopened As New Form1()
+        unopened.Button_Click(unopened.Button2, EventArgs.Empty)
+
         Dim form As Form1 = Open()
         CloseMsgBoxDuring(form, Sub() form.Button_Click(form.Button2, EventArgs.Empty))
         Assert.Equal(form.TextBox1.Text, HashOnDisk())
