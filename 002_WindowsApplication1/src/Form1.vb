@@ -1,9 +1,9 @@
 Imports PackageIO
 Imports System.IO
 Public Class Form1
-    Public a1 As Byte()
+    Public saveData As Byte()
     ''' <summary>
-    ''' Eight bytes, copied from 0xFAA4 to 0xFAAB of a1 for display.
+    ''' Eight bytes, copied from 0xFAA4 to 0xFAAB of saveData for display.
     ''' </summary>
     Public hash(7) As Byte
     Dim filepath As String
@@ -21,81 +21,82 @@ Public Class Form1
     Sub Readfile()
         Dim fileReader As New Reader(filepath, Endian.Little, 0L, FileAccess.Read, FileShare.ReadWrite)
         ' Only the first 0x10000 bytes are kept, and the writes cover that same range.
-        a1 = fileReader.ReadBytes(&H10000)
+        saveData = fileReader.ReadBytes(&H10000)
         fileReader.Close()
         UpdateText()
     End Sub
-    'Called when the "Fix" button is pressed, calculates hash and writes result to a1.
+    'Called when the "Fix" button is pressed, calculates hash and writes result to saveData.
     Sub Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Does nothing before Open, since filepath and a1 are set only by Readfile.
+        ' Does nothing before Open, since filepath and saveData are set only by Readfile.
         If filepath Is Nothing Then Exit Sub
         Dim fileWriter As New Writer(filepath, Endian.Little, 0L, FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
-        WriteChaoSaveChecksum(a1)
-        fileWriter.WriteBytes(a1, &H10000, Endian.Little)
+        WriteChaoSaveChecksum(saveData)
+        fileWriter.WriteBytes(saveData, &H10000, Endian.Little)
         fileWriter.Close()
         MsgBox("Hash fixed!")
     End Sub
     'Reset hash, set it to something, then calculate it again and update the original.
-    Sub WriteChaoSaveChecksum(ByVal a1 As Byte())
+    Sub WriteChaoSaveChecksum(ByVal saveData As Byte())
         Dim rnd As New Random()
         ' Must come before the calculation, because the summed range includes 0xFAA4 to 0xFAAB and
-        ' a stale hash would change the result. ZeroHash works on the field a1, so the argument
-        ' must be that same array.
+        ' a stale hash would change the result. ZeroHash works on the field saveData, so the
+        ' argument must be that same array.
         ZeroHash()
         ' NextDouble is below 1, so the product stays under 0.008 and Fix always gives 0; these
         ' bytes end up zero.
-        a1(&HFAA5) = CByte(Fix(rnd.NextDouble() * 3.0517578125E-05 * 255.999893188477))
-        a1(&HFAA8) = CByte(Fix(rnd.NextDouble() * 3.0517578125E-05 * 255.999893188477))
-        a1(&HFAAA) = CByte(Fix(rnd.NextDouble() * 3.0517578125E-05 * 255.999893188477))
-        Dim v2 = CalcChaoSaveChecksum(a1)
+        saveData(&HFAA5) = CByte(Fix(rnd.NextDouble() * 3.0517578125E-05 * 255.999893188477))
+        saveData(&HFAA8) = CByte(Fix(rnd.NextDouble() * 3.0517578125E-05 * 255.999893188477))
+        saveData(&HFAAA) = CByte(Fix(rnd.NextDouble() * 3.0517578125E-05 * 255.999893188477))
+        Dim checksum = CalcChaoSaveChecksum(saveData)
         ' The result is split over the slot, e.g. &H11223344 gives 0xFAA9=44, 0xFAA4=33,
         ' 0xFAAB=22, 0xFAA6=11.
-        a1(&HFAA5 + 4) = CByte((v2 And &HFF&))
-        a1(&HFAA4) = CByte((v2 >> 8) And &HFF)
-        a1(&HFAA5 + 6) = CByte((v2 >> &H10) And &HFF)
-        a1(&HFAA6) = CByte((v2 >> &H18) And &HFF)
+        saveData(&HFAA9) = CByte(checksum And &HFF&)
+        saveData(&HFAA4) = CByte((checksum >> 8) And &HFF)
+        saveData(&HFAAB) = CByte((checksum >> &H10) And &HFF)
+        saveData(&HFAA6) = CByte((checksum >> &H18) And &HFF)
         ' Set after the calculation, so the checksum was computed with this byte at zero.
-        a1(&HFAA7) = CByte(Fix(rnd.NextDouble() * 3.0517578125E-05 * 255.999893188477))
+        saveData(&HFAA7) = CByte(Fix(rnd.NextDouble() * 3.0517578125E-05 * 255.999893188477))
         UpdateText()
     End Sub
     'Reset old hash to (0)
     Private Sub ZeroHash()
-        a1(&HFAA4) = 0
-        a1(&HFAA5) = 0
-        a1(&HFAA6) = 0
-        a1(&HFAA7) = 0
-        a1(&HFAA8) = 0
-        a1(&HFAA9) = 0
-        a1(&HFAAA) = 0
-        a1(&HFAAB) = 0
+        saveData(&HFAA4) = 0
+        saveData(&HFAA5) = 0
+        saveData(&HFAA6) = 0
+        saveData(&HFAA7) = 0
+        saveData(&HFAA8) = 0
+        saveData(&HFAA9) = 0
+        saveData(&HFAAA) = 0
+        saveData(&HFAAB) = 0
         ' The file on disk gets the zeroed hash here, before the new one is computed.
         Dim fileWriter As New Writer(filepath, Endian.Little, 0L, FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
-        fileWriter.WriteBytes(a1, &H10000, Endian.Little)
+        fileWriter.WriteBytes(saveData, &H10000, Endian.Little)
         fileWriter.Close()
     End Sub
     'Calculate hash... somehow.
-    Private Shared Function CalcChaoSaveChecksum(ByVal a1 As Byte()) As UInteger
+    Private Shared Function CalcChaoSaveChecksum(ByVal saveData As Byte()) As UInteger
         ' Covers 0x3040 through 0xFAAB (0x3040 + 51820 = 0xFAAC), which includes the eight hash
-        ' bytes, so a1 needs at least 0xFAAC bytes and the hash slot must be set before this runs.
-        Dim v1 As Integer = &H3040
-        Dim v2 As UInteger = 51820
-        Dim v3 As UInteger = &H6368616F
+        ' bytes, so saveData needs at least 0xFAAC bytes and the hash slot must be set before this
+        ' runs.
+        Dim offset As Integer = &H3040
+        Dim remaining As UInteger = 51820
+        Dim checksum As UInteger = &H6368616F
         Do
-            ' Table-driven update, one byte per step; v3 is UInteger, so the shift right brings in
-            ' zeros.
-            v3 = (ChecksumTable(a1(v1) Xor CByte((v3 And 255))) Xor (v3 >> 8))
-            v1 += 1
-            v2 -= 1
-        Loop While v2 <> 0
+            ' Table-driven update, one byte per step; checksum is UInteger, so the shift right brings
+            ' in zeros.
+            checksum = ChecksumTable(saveData(offset) Xor CByte(checksum And 255)) Xor (checksum >> 8)
+            offset += 1
+            remaining -= 1
+        Loop While remaining <> 0
         ' Changing the seed or this final XOR changes every result.
-        Return v3 Xor &H686F6765
+        Return checksum Xor &H686F6765
     End Function
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
     End Sub
     Private Sub UpdateText()
-        Array.Copy(a1, &HFAA4, hash, 0, 8)
+        Array.Copy(saveData, &HFAA4, hash, 0, hash.Length)
         Dim sb As System.Text.StringBuilder
-        If IsNothing(a1) Then
+        If IsNothing(saveData) Then
             TextBox1.Text = "Empty"
         Else
             sb = New System.Text.StringBuilder(hash.Length * 2)

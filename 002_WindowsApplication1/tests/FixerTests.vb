@@ -61,9 +61,9 @@ Public Class FixerTests
     Public Sub TheOldChecksumDoesNotCount()
         WriteSave()
         Dim form As Form1 = Open()
-        form.WriteChaoSaveChecksum(form.a1)
+        form.WriteChaoSaveChecksum(form.saveData)
         Dim first As String = form.TextBox1.Text
-        form.WriteChaoSaveChecksum(form.a1)
+        form.WriteChaoSaveChecksum(form.saveData)
         Assert.Equal(first, form.TextBox1.Text)
     End Sub
 
@@ -71,18 +71,18 @@ Public Class FixerTests
     Public Sub TheChecksumCoversOnly0x3040To0xFAA3()
         WriteSave()
         Dim form As Form1 = Open()
-        form.WriteChaoSaveChecksum(form.a1)
+        form.WriteChaoSaveChecksum(form.saveData)
         Dim original As String = form.TextBox1.Text
         For Each offset As Integer In {&H303F, &HFAAC}
-            form.a1(offset) = form.a1(offset) Xor CByte(1)
-            form.WriteChaoSaveChecksum(form.a1)
+            form.saveData(offset) = form.saveData(offset) Xor CByte(1)
+            form.WriteChaoSaveChecksum(form.saveData)
             Assert.Equal(original, form.TextBox1.Text)
         Next
         For Each offset As Integer In {&H3040, &HFAA3}
-            form.a1(offset) = form.a1(offset) Xor CByte(1)
-            form.WriteChaoSaveChecksum(form.a1)
+            form.saveData(offset) = form.saveData(offset) Xor CByte(1)
+            form.WriteChaoSaveChecksum(form.saveData)
             Assert.NotEqual(original, form.TextBox1.Text)
-            form.a1(offset) = form.a1(offset) Xor CByte(1)
+            form.saveData(offset) = form.saveData(offset) Xor CByte(1)
         Next
     End Sub
 End Class
